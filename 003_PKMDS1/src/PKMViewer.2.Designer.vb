@@ -1,0 +1,49 @@
+Partial Class PKMViewer
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblMove2Name As System.Windows.Forms.Label
+    Friend WithEvents lblMoves2 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblMove1PP As System.Windows.Forms.Label
+    Friend WithEvents pbMove1Var As System.Windows.Forms.PictureBox
+    Friend WithEvents pbMove1Type As System.Windows.Forms.PictureBox
+    Friend WithEvents lblMove1Acc As System.Windows.Forms.Label
+    Friend WithEvents lblMove1Pwr As System.Windows.Forms.Label
+    Friend WithEvents lblMove1Name As System.Windows.Forms.Label
+    Friend WithEvents lblMoves1 As System.Windows.Forms.Label
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox32 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblSheen As System.Windows.Forms.Label
+    Friend WithEvents pbSheen As System.Windows.Forms.ProgressBar
+    Friend WithEvents GroupBox31 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnLoad As System.Windows.Forms.Button
+    Friend WithEvents fileOpen As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents pbRib1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib38 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib37 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib36 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib35 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib34 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib33 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib32 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib31 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib30 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib29 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib28 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib27 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib26 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib25 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib24 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib23 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib22 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib21 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib20 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib19 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib18 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib17 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib16 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib15 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib14 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRib13 As System.Windows.Forms.PictureBox
+End Class
