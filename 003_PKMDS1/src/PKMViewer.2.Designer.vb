@@ -17,6 +17,7 @@ Partial Class PKMViewer
     Friend WithEvents pbSheen As System.Windows.Forms.ProgressBar
     Friend WithEvents GroupBox31 As System.Windows.Forms.GroupBox
     Friend WithEvents btnLoad As System.Windows.Forms.Button
+    Friend WithEvents btnLoadDir As System.Windows.Forms.Button
     Friend WithEvents fileOpen As System.Windows.Forms.OpenFileDialog
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents pbRib1 As System.Windows.Forms.PictureBox

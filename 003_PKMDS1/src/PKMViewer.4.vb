@@ -295,6 +295,7 @@ Partial Public Class PKMViewer
                         strFileName = strDIRPKMs(DirPKMIndex)
                         Me.Text = Me.Text & " - " & DirPKMIndex & " / " & TotalDirPKMs
                     End If
+                    PKM = OpenPKMFile(strFileName, UCase(strFileName.Substring(strFileName.Length - 4, 4)) = ".BIN")
                     PKM_Read()
                     e.SuppressKeyPress = True
                 Case Keys.Down
@@ -306,6 +307,7 @@ Partial Public Class PKMViewer
                         strFileName = strDIRPKMs(DirPKMIndex)
                         Me.Text = Me.Text & " - " & DirPKMIndex & " / " & TotalDirPKMs
                     End If
+                    PKM = OpenPKMFile(strFileName, UCase(strFileName.Substring(strFileName.Length - 4, 4)) = ".BIN")
                     PKM_Read()
                     e.SuppressKeyPress = True
             End Select
@@ -354,7 +356,7 @@ Partial Public Class PKMViewer
 
     End Sub
 
-    Private Sub btnLoadDir_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnLoadDir_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLoadDir.Click
         Try
             Dim dirPath As String = ""
             Using Fld As New FolderBrowserDialog
@@ -391,6 +393,7 @@ Partial Public Class PKMViewer
 
             ' The counter shows the zero-based index, so the first of 12 files reads "0 / 12".
             Me.Text = Me.Text & " - " & DirPKMIndex & " / " & TotalDirPKMs
+            PKM = OpenPKMFile(strFileName, UCase(strFileName.Substring(strFileName.Length - 4, 4)) = ".BIN")
             PKM_Read()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Error " & Err.Number & ":")
@@ -415,7 +418,7 @@ Partial Public Class PKMViewer
         Me.Focus()
     End Sub
 
-    Private Sub btnLoadDir_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnLoadDir_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnLoadDir.MouseUp
         Me.Focus()
     End Sub
 

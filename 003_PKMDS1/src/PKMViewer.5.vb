@@ -11,6 +11,8 @@ Partial Public Class PKMViewer
     Public PKM As PokemonLib.Pokemon
     Public dir As Boolean
     Dim TotalDirPKMs As Integer
+    Dim strDIRPKMs As String()
+    Dim DirPKMIndex As Integer
 
     Private Const MenuName = "Folder\shell\NewMenuOption"
     Private Const Command = "Folder\shell\NewMenuOption\command"
@@ -108,6 +110,7 @@ Partial Public Class PKMViewer
         ' non-.pkm first argument opens nothing.
         If args(0) <> "" Then
             strFileName = args(0)
+            PKM = OpenPKMFile(strFileName, UCase(strFileName.Substring(strFileName.Length - 4, 4)) = ".BIN")
             PKM_Read()
         End If
 

@@ -1,6 +1,12 @@
 Partial Public Class PKMViewer
 	Inherits System.Windows.Forms.Form
 
+	Private components As System.ComponentModel.IContainer
+
+	Public Sub New()
+		InitializeComponent()
+	End Sub
+
 	<System.Diagnostics.DebuggerStepThrough()> _
 	Private Sub InitializeComponent()
 		Me.components = New System.ComponentModel.Container
@@ -256,6 +262,7 @@ Partial Public Class PKMViewer
 		Me.pbSheen = New System.Windows.Forms.ProgressBar
 		Me.GroupBox31 = New System.Windows.Forms.GroupBox
 		Me.btnLoad = New System.Windows.Forms.Button
+		Me.btnLoadDir = New System.Windows.Forms.Button
 		Me.fileOpen = New System.Windows.Forms.OpenFileDialog
 		Me.toolTipInfo = New System.Windows.Forms.ToolTip(Me.components)
 		Me.lblRibCount = New System.Windows.Forms.Label
@@ -3214,10 +3221,19 @@ Partial Public Class PKMViewer
 		'
 		Me.btnLoad.Location = New System.Drawing.Point(12, 425)
 		Me.btnLoad.Name = "btnLoad"
-		Me.btnLoad.Size = New System.Drawing.Size(143, 23)
+		Me.btnLoad.Size = New System.Drawing.Size(70, 23)
 		Me.btnLoad.TabIndex = 0
 		Me.btnLoad.Text = "&Load"
 		Me.btnLoad.UseVisualStyleBackColor = true
+		'
+		'btnLoadDir
+		'
+		Me.btnLoadDir.Location = New System.Drawing.Point(85, 425)
+		Me.btnLoadDir.Name = "btnLoadDir"
+		Me.btnLoadDir.Size = New System.Drawing.Size(70, 23)
+		Me.btnLoadDir.TabIndex = 1
+		Me.btnLoadDir.Text = "Load &Dir"
+		Me.btnLoadDir.UseVisualStyleBackColor = true
 		'
 		'fileOpen
 		'
@@ -3251,6 +3267,7 @@ Partial Public Class PKMViewer
 		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
 		Me.ClientSize = New System.Drawing.Size(762, 460)
 		Me.Controls.Add(Me.btnLoad)
+		Me.Controls.Add(Me.btnLoadDir)
 		Me.Controls.Add(Me.GroupBox4)
 		Me.Controls.Add(Me.GroupBox54)
 		Me.Controls.Add(Me.GroupBox8)
