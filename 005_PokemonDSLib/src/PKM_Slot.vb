@@ -20,4 +20,25 @@ Public Class PKM_Slot
             End If
         End Set
     End Property
+
+    Private mBorder As Windows.Forms.BorderStyle
+
+    ''' <summary>
+    ''' The slot draws its own border: under Mono, changing a picture box's border remakes its
+    ''' window, which would end the drag that the storage box starts right after.
+    ''' </summary>
+    Public Shadows Property BorderStyle As Windows.Forms.BorderStyle
+        Get
+            Return mBorder
+        End Get
+        Set(ByVal value As Windows.Forms.BorderStyle)
+            mBorder = value
+            Invalidate()
+        End Set
+    End Property
+
+    Protected Overrides Sub OnPaint(ByVal pe As PaintEventArgs)
+        MyBase.OnPaint(pe)
+        If mBorder <> Windows.Forms.BorderStyle.None Then ControlPaint.DrawBorder(pe.Graphics, ClientRectangle, Color.Black, ButtonBorderStyle.Solid)
+    End Sub
 End Class

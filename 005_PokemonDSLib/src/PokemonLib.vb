@@ -59,9 +59,21 @@ Partial Public Module PokemonLib
         End Get
     End Property
 
-    Public ReadOnly Property _Hand1 As Icon
+    Private mHand1 As Cursor
+
+    ''' <summary>
+    ''' The Box_Hand_1 icon as a cursor, kept for the program's life: the storage box makes its
+    ''' pointer from this handle, which must be a cursor's under Mono as under Windows.
+    ''' </summary>
+    Public ReadOnly Property _Hand1 As Cursor
         Get
-            Return My.Resources.Box_Hand_1
+            If mHand1 Is Nothing Then
+                Dim s As New IO.MemoryStream
+                My.Resources.Box_Hand_1.Save(s)
+                s.Position = 0
+                mHand1 = New Cursor(s)
+            End If
+            Return mHand1
         End Get
     End Property
 #End Region
