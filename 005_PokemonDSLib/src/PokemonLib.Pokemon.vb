@@ -108,6 +108,13 @@ Partial Public Module PokemonLib
 
         ''' <summary>Writes the file; size says stored (136) or party (236) form, encrypted the game's form.</summary>
         Public Sub Export(ByVal path As String, ByVal encrypted As Boolean, ByVal size As PKM_Size_Formats)
+            Dim bytes As Byte() = ToBytes(size)
+            If encrypted Then bytes = EncryptPKM(bytes)
+            IO.File.WriteAllBytes(path, bytes)
+        End Sub
+
+        ''' <summary>The plain file bytes in the given form, with a new checksum.</summary>
+        Friend Function ToBytes(ByVal size As PKM_Size_Formats) As Byte()
             Dim p As Pokemon = Me
             If size = PKM_Size_Formats.Generation_4_Party And Not IsParty Then p = PC_to_Party(Me)
             Dim bytes(size - 1) As Byte
@@ -115,9 +122,8 @@ Partial Public Module PokemonLib
             Dim sum As UShort = Checksum(bytes)
             bytes(6) = sum And &HFF
             bytes(7) = sum >> 8
-            If encrypted Then bytes = EncryptPKM(bytes)
-            IO.File.WriteAllBytes(path, bytes)
-        End Sub
+            Return bytes
+        End Function
 
         Public Property PID As UInteger
             Get
