@@ -489,8 +489,8 @@ Partial Public Module PokemonLib
         Public HP, Attack, Defense, Speed, SpAttack, SpDefense, GenderRatio As Integer
         Public Sub New(ByVal species As Integer)
             Dim s As String() = dPKMSpecies(species)
-            Type(0) = New mType(TypeOf_(s(1)))
-            Type(1) = New mType(TypeOf_(s(2)))
+            Type(0) = New mType(TypeIndex(s(1)))
+            Type(1) = New mType(TypeIndex(s(2)))
             HP = s(3) : Attack = s(4) : Defense = s(5) : Speed = s(6) : SpAttack = s(7) : SpDefense = s(8) : GenderRatio = s(10)
         End Sub
     End Class
@@ -620,7 +620,7 @@ Partial Public Module PokemonLib
         End Property
         Public ReadOnly Property Type As mType
             Get
-                Return New mType(TypeOf_(Row(1)))
+                Return New mType(TypeIndex(Row(1)))
             End Get
         End Property
         Public ReadOnly Property BattleCategory As mPicture

@@ -35,10 +35,10 @@ Partial Public Module PokemonLib
         Friend Sub New(ByVal bytes As Byte(), ByVal useBackup As Boolean)
             If bytes.Length <> SaveSize Then Throw New IO.InvalidDataException("This is not a Diamond/Pearl save file: it has " & bytes.Length & " bytes, not 524288.")
             Data = bytes
-            Dim current As Integer = Newer(0, GeneralSize)
+            Dim current As Integer = NewerHalf()
             Dim half As Integer = If(useBackup, 1 - current, current)
             GeneralOffset = half * &H40000
-            If Not BlockValid(GeneralOffset, GeneralSize, 0) Then
+            If Not GeneralValid(GeneralOffset) Then
                 Throw New IO.InvalidDataException("The " & If(useBackup, "backup", "current") & " general block of this save fails its check.")
             End If
             ' The game takes the storage copy saved together with this general copy (same link counter).
@@ -56,16 +56,17 @@ Partial Public Module PokemonLib
             Return BitConverter.ToUInt32(Data, offset + size - back)
         End Function
 
-        Friend Function BlockValid(ByVal offset As Integer, ByVal size As Integer, ByVal id As Integer) As Boolean
-            Return Footer(offset, size, &HC) = size And Footer(offset, size, 8) = &H20060623UI _
-                And BitConverter.ToUInt16(Data, offset + size - 4) = id _
-                And BitConverter.ToUInt16(Data, offset + size - 2) = SaveCRC(Data, offset, size - &H14)
+        ''' <summary>Size, magic, block id 0 and CRC of the general block's footer match.</summary>
+        Private Function GeneralValid(ByVal offset As Integer) As Boolean
+            Return Footer(offset, GeneralSize, &HC) = GeneralSize And Footer(offset, GeneralSize, 8) = &H20060623UI _
+                And BitConverter.ToUInt16(Data, offset + GeneralSize - 4) = 0 _
+                And BitConverter.ToUInt16(Data, offset + GeneralSize - 2) = SaveCRC(Data, offset, GeneralSize - &H14)
         End Function
 
-        ''' <summary>The half (0 or 1) whose copy of the block has the larger counters; FFFFFFFF was never written.</summary>
-        Private Function Newer(ByVal start As Integer, ByVal size As Integer) As Integer
+        ''' <summary>The half (0 or 1) whose general block has the larger counters; FFFFFFFF was never written.</summary>
+        Private Function NewerHalf() As Integer
             For Each back As Integer In {&H14, &H10}
-                Dim a As Long = Footer(start, size, back), b As Long = Footer(start + &H40000, size, back)
+                Dim a As Long = Footer(0, GeneralSize, back), b As Long = Footer(&H40000, GeneralSize, back)
                 If a = UInteger.MaxValue Then a = -1
                 If b = UInteger.MaxValue Then b = -1
                 If a <> b Then Return If(b > a, 1, 0)

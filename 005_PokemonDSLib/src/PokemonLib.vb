@@ -208,7 +208,7 @@ Partial Public Module PokemonLib
         Return Array.IndexOf(GrowthNames, dPKMSpecies(species)(9))
     End Function
 
-    Friend Function TypeOf_(ByVal name As String) As Integer
+    Friend Function TypeIndex(ByVal name As String) As Integer
         Return Array.IndexOf(TypeNames, name)
     End Function
 
