@@ -151,7 +151,7 @@ Partial Public Module PokemonLib
 
         Public Property Trainer As mTrainer
             Get
-                Return New mTrainer(ReadText(Data, &H68, 8), New mGender(Data(&H84) >> 7), U16(&HC), U16(&HE), Origins.Hometown.Value = Hometowns.Sinnoh)
+                Return New mTrainer(ReadText(Data, &H68, 8), New mGender(Data(&H84) >> 7), U16(&HC), U16(&HE), Data(&H5F) = Hometowns.Sinnoh)
             End Get
             Set(ByVal value As mTrainer)
                 WriteText(Data, &H68, 8, value.Name)
@@ -329,16 +329,18 @@ Partial Public Module PokemonLib
         ''' <summary>EXP still needed for the next level; 0 at level 100.</summary>
         Public ReadOnly Property TNL As Integer
             Get
-                If Level = 100 Then Return 0
-                Return EXPForLevel(GrowthOf(Species.ID), Level + 1) - EXP
+                Dim lv As Integer = Level
+                If lv = 100 Then Return 0
+                Return EXPForLevel(GrowthOf(Species.ID), lv + 1) - EXP
             End Get
         End Property
 
         ''' <summary>TNL as a fraction of TNL + EXP, from 0 to 1.</summary>
         Public ReadOnly Property TNLPercent As Double
             Get
-                If TNL + EXP = 0 Then Return 0
-                Return TNL / (TNL + EXP)
+                Dim left As Integer = TNL
+                If left + EXP = 0 Then Return 0
+                Return left / (left + EXP)
             End Get
         End Property
 
