@@ -137,16 +137,18 @@ Public Class dlgOrigins
         ' Platinum passes the location key as both mMet arguments. Other games pass 0 as the
         ' second.
         If rdPlatinum.Checked = True Then
-            ' There is no Exit For, so if two keys share a name, the last match wins.
+            ' If two keys share a name, the first match wins.
             For Each entry In PokemonLib.dpLocations
                 If entry.Value = lstEggLoc.SelectedItem.ToString Then
                     o.Egg.Location = New PokemonLib.mMet(entry.Key, entry.Key)
+                    Exit For
                 End If
             Next
         Else
             For Each entry In PokemonLib.dpLocations
                 If entry.Value = lstEggLoc.SelectedItem.ToString Then
                     o.Egg.Location = New PokemonLib.mMet(entry.Key, CType(0, PokemonLib.DSLocations))
+                    Exit For
                 End If
             Next
         End If
@@ -165,12 +167,14 @@ Public Class dlgOrigins
             For Each entry In PokemonLib.dpLocations
                 If entry.Value = lstMetLoc.SelectedItem.ToString Then
                     o.Location = New PokemonLib.mMet(entry.Key, entry.Key)
+                    Exit For
                 End If
             Next
         Else
             For Each entry In PokemonLib.dpLocations
                 If entry.Value = lstMetLoc.SelectedItem.ToString Then
                     o.Location = New PokemonLib.mMet(entry.Key, CType(0, PokemonLib.DSLocations))
+                    Exit For
                 End If
             Next
         End If
@@ -199,9 +203,10 @@ Public Class dlgOrigins
                 End If
             Next
         Else
-            ' Selecting entry 0 fires the egg-location handler first. The two assignments below
-            ' then clear the date and location it stored.
-            With PKM.Origins
+            ' Selecting entry 0 fires the egg-location handler first. The date and location it
+            ' stored are then cleared and written back to PKM.
+            Dim o As PokemonLib.mOrigins = PKM.Origins
+            With o
                 For i As Integer = 0 To lstEggLoc.Items.Count - 1
                     If lstEggLoc.Items(i) = PokemonLib.dpLocations(CType(0, PokemonLib.DSLocations)) Then
                         lstEggLoc.SelectedIndex = i
@@ -210,6 +215,7 @@ Public Class dlgOrigins
                 .Egg.EggDate = Nothing
                 .Egg.Location = New PokemonLib.mMet(Nothing, Nothing)
             End With
+            PKM.Origins = o
         End If
     End Sub
 

@@ -34,6 +34,23 @@ Public Class GeneratorTests
     End Sub
 
     <Fact>
+    Public Sub OriginsStepSetsAnEggOnlyWhileMetAsEggIsTicked()
+        Dim PKM As New Pokemon With {.Species = New mSpecies(25)}
+        ' Egg year, egg place (7E, 44) and met place (80); "Mystery Zone" is both 0 and 2012.
+        Dim places = Function() String.Join(" ", PKM.Origins.Egg.EggDate.Year, CInt(PKM.Origins.Egg.Location.dpLocation), CInt(PKM.Origins.Egg.Location.ptLocation), CInt(PKM.Origins.Location.dpLocation))
+        dlgOrigins.PKM = PKM
+        Using origins As New dlgOrigins
+            origins.Show()
+            Assert.Equal("1 0 0 0", places())
+            Control(origins, "CheckBox1").Checked = True
+            Control(origins, "eggDTP").Value = New Date(2010, 5, 6)
+            Assert.Equal("2010 2000 0 0", places())
+            Control(origins, "CheckBox1").Checked = False
+            Assert.Equal("1 0 0 0", places())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ActivatorsClearTheChosenButtonsBits()
         Assert.Equal("B2101D40 00000000", Code(&HFFFF, 0, 0)(0))
         Assert.Equal("94000130 FCFF0000", Code(&HFCFF, 0, 0)(0))
