@@ -29,7 +29,7 @@ Public Class SaveFileTests
         BitConverter.GetBytes(SaveCRC(d, start, size - &H14)).CopyTo(d, f + 18)
     End Sub
 
-    Private Shared Function Temp(ByVal bytes As Byte()) As String
+    Friend Shared Function Temp(ByVal bytes As Byte()) As String
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString("N") & ".sav")
         IO.File.WriteAllBytes(path, bytes)
         Return path

@@ -15,9 +15,7 @@ Public Class StorageTests
         WriteText(d, Storage + &H11EE4, 20, "MY BOX")
         WriteText(d, Storage + &H11EE4 + &H28, 20, "Ä-Z 2")
         SaveFileTests.Footer(d, Storage, &H121E0, 1, 5)
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString("N") & ".sav")
-        IO.File.WriteAllBytes(path, d)
-        Return OpenSaveFile(path, False)
+        Return OpenSaveFile(SaveFileTests.Temp(d), False)
     End Function
 
     <Fact>
