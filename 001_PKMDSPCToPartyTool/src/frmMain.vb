@@ -31,6 +31,7 @@ Public Class frmMain
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        If PKM Is Nothing Then Exit Sub
         Me.saveFile.FileName = PKM.Species.Name
         If saveFile.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
         If saveFile.FileName = "" Then Exit Sub

@@ -6,7 +6,7 @@ Public Class GeneratorTests
         InitializeDictionaries()
     End Sub
 
-    Private Shared Function Control(ByVal form As Form, ByVal name As String) As Object
+    Friend Shared Function Control(ByVal form As Form, ByVal name As String) As Object
         Return form.GetType.GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(form)
     End Function
 

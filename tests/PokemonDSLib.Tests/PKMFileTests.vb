@@ -35,6 +35,15 @@ Public Class PKMFileTests
     End Sub
 
     <Fact>
+    Public Sub SaveBeforeAnyFileIsOpenedDoesNothing()
+        Using tool As New PKMDS_PC_To_Party_Tool.frmMain
+            tool.Show()
+            ' Save is enabled before Load: with no creature it ends without asking for a file.
+            GeneratorTests.Control(tool, "btnSave").PerformClick()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ExportWritesChecksumAndEncryptionRoundTrips()
         Dim bulby As Pokemon = OpenPKMFile("Data/bulby.bin", True)
         Dim plain As String = Temp(".pkm")
