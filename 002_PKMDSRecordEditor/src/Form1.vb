@@ -29,13 +29,17 @@ Public Class Form1
 
             'Tries to open file using Backups instead of normal file
             MsgBox(ex.Message)
-            S = OpenSaveFile(fileOpen.FileName, True)
+            Try
+                S = OpenSaveFile(fileOpen.FileName, True)
+            Catch ex2 As Exception
+                MsgBox(ex2.Message)
+            End Try
 
 
         Finally
-            ' Runs after either open attempt, so the form is refilled from whatever S holds when
+            ' Runs after either open attempt, so the form is refilled from whatever save S holds when
             ' the block ends.
-            SetFormProperties()
+            If S.GetType() IsNot GetType(Object) Then SetFormProperties()
         End Try
 
 
@@ -53,7 +57,7 @@ Public Class Form1
             Return
         End If
 
-        S.SaveData(saveFile.FileName)
+        If S.GetType() IsNot GetType(Object) Then S.SaveData(saveFile.FileName)
     End Sub
 
     ''' <summary>
