@@ -20,6 +20,8 @@ Namespace My
                 Dim info As New FileInfo(e.CommandLine(0))
                 If LCase(info.Extension) = ".pkm" Or LCase(info.Extension) = ".bin" Then
                     My.Forms.PKMViewer.strFileName = e.CommandLine(0)
+                Else
+                    Exit Sub
                 End If
                 My.Forms.PKMViewer.strFileName = e.CommandLine(0)
                 ' Passes True only when the name ends in ".bin" in any case, e.g. "save.BIN". A
