@@ -90,7 +90,7 @@ Partial Public Class PKMViewer
         For Each strFile As String In My.Application.CommandLineArgs
             Try
                 Dim fi As New FileInfo(strFile)
-                If fi.Extension = ".pkm" Then
+                If String.Equals(fi.Extension, ".pkm", StringComparison.OrdinalIgnoreCase) Then
                     args(arg) = strFile
                 End If
             Catch ex As Exception
@@ -108,7 +108,7 @@ Partial Public Class PKMViewer
 
         ' Only the first argument is opened. A Nothing slot compares equal to "" here, so a
         ' non-.pkm first argument opens nothing.
-        If args(0) <> "" Then
+        If args(0) <> "" AndAlso args(0) <> "Could not write argument." Then
             strFileName = args(0)
             PKM = OpenPKMFile(strFileName, UCase(strFileName.Substring(strFileName.Length - 4, 4)) = ".BIN")
             PKM_Read()
@@ -145,7 +145,7 @@ Partial Public Class PKMViewer
     Private Sub pbRib_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbRib1.MouseHover, pbRib2.MouseHover, pbRib3.MouseHover, pbRib4.MouseHover, pbRib5.MouseHover, pbRib6.MouseHover, pbRib7.MouseHover, pbRib8.MouseHover, pbRib9.MouseHover, pbRib10.MouseHover, pbRib11.MouseHover, pbRib12.MouseHover, pbRib13.MouseHover, pbRib14.MouseHover, pbRib15.MouseHover, pbRib16.MouseHover, pbRib17.MouseHover, pbRib18.MouseHover, pbRib19.MouseHover, pbRib20.MouseHover, pbRib21.MouseHover, pbRib22.MouseHover, pbRib23.MouseHover, pbRib24.MouseHover, pbRib25.MouseHover, pbRib26.MouseHover, pbRib27.MouseHover, pbRib28.MouseHover, pbRib29.MouseHover, pbRib30.MouseHover, pbRib31.MouseHover, pbRib32.MouseHover, pbRib33.MouseHover, pbRib34.MouseHover, pbRib35.MouseHover, pbRib36.MouseHover, pbRib37.MouseHover, pbRib38.MouseHover, pbRib39.MouseHover, pbRib40.MouseHover, pbRib41.MouseHover, pbRib42.MouseHover, pbRib43.MouseHover, pbRib44.MouseHover, pbRib45.MouseHover, pbRib46.MouseHover, pbRib47.MouseHover, pbRib48.MouseHover, pbRib49.MouseHover, pbRib50.MouseHover, pbRib51.MouseHover, pbRib52.MouseHover, pbRib53.MouseHover, pbRib54.MouseHover, pbRib55.MouseHover, pbRib56.MouseHover, pbRib57.MouseHover, pbRib58.MouseHover, pbRib59.MouseHover, pbRib60.MouseHover, pbRib61.MouseHover, pbRib62.MouseHover, pbRib63.MouseHover, pbRib64.MouseHover, pbRib65.MouseHover, pbRib66.MouseHover, pbRib67.MouseHover, pbRib68.MouseHover, pbRib69.MouseHover, pbRib70.MouseHover, pbRib71.MouseHover, pbRib72.MouseHover, pbRib73.MouseHover, pbRib74.MouseHover, pbRib75.MouseHover, pbRib76.MouseHover, pbRib77.MouseHover, pbRib78.MouseHover, pbRib79.MouseHover, pbRib80.MouseHover
         ' Empty ribbon slots have no image, so hovering over them shows no tooltip. Because this
         ' uses And rather than AndAlso, both checks always run.
-        If sender.tag <> "" And sender.image <> Nothing Then
+        If sender.tag <> "" And sender.image IsNot Nothing Then
             Me.toolTipInfo.Show(sender.tag, sender, 5000)
         End If
     End Sub
