@@ -20,8 +20,8 @@ Public Class dlgMoves
 
     ''' <summary>
     ''' Copies all four slots from PKM into the controls. A NumericUpDown throws if given a value
-    ''' outside its range (CurPP 0 to 100, PP Up 0 to 3). The empty Catch then ends the refresh at
-    ''' that point, and later slots keep what they showed.
+    ''' outside its range (CurPP 0 to 100, PP Up 0 to 3). Each slot has its own empty Catch, which
+    ''' ends only that slot's refresh at that point; the other slots are still refreshed.
     ''' </summary>
     Public Sub SetFormProperties()
         Try
@@ -38,7 +38,10 @@ Public Class dlgMoves
             numMove1CurPP.Value = PKM.Moves(0).CurrentPP
             lblMove1MaxPP.Text = PKM.Moves(0).TotalPP.ToString
             numMove1PPUp.Value = PKM.mM1PPUp
+        Catch ex As Exception
+        End Try
 
+        Try
             lstMove2.Enabled = True
             numMove2CurPP.Enabled = True
             lblMove2MaxPP.Enabled = True
@@ -50,7 +53,10 @@ Public Class dlgMoves
             numMove2CurPP.Value = PKM.Moves(1).CurrentPP
             lblMove2MaxPP.Text = PKM.Moves(1).TotalPP.ToString
             numMove2PPUp.Value = PKM.mM2PPUp
+        Catch ex As Exception
+        End Try
 
+        Try
             lstMove3.Enabled = True
             numMove3CurPP.Enabled = True
             lblMove3MaxPP.Enabled = True
@@ -62,7 +68,10 @@ Public Class dlgMoves
             numMove3CurPP.Value = PKM.Moves(2).CurrentPP
             lblMove3MaxPP.Text = PKM.Moves(2).TotalPP.ToString
             numMove3PPUp.Value = PKM.mM3PPUp
+        Catch ex As Exception
+        End Try
 
+        Try
             lstMove4.Enabled = True
             numMove4CurPP.Enabled = True
             lblMove4MaxPP.Enabled = True
@@ -192,7 +201,7 @@ Public Class dlgMoves
     End Sub
 
     ''' <summary>
-    ''' Writes all four boxes back, whichever one changed.
+    ''' Writes back only the box that changed.
     ''' </summary>
     Private Sub numMove1CurPP_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numMove4CurPP.ValueChanged, numMove3CurPP.ValueChanged, numMove2CurPP.ValueChanged, numMove1CurPP.ValueChanged
         If PKM Is New Pokemon Then
@@ -200,10 +209,10 @@ Public Class dlgMoves
         End If
 
         Dim cmove() = PKM.Moves
-        cmove(0).CurrentPP = CByte(numMove1CurPP.Value)
-        cmove(1).CurrentPP = CByte(numMove2CurPP.Value)
-        cmove(2).CurrentPP = CByte(numMove3CurPP.Value)
-        cmove(3).CurrentPP = CByte(numMove4CurPP.Value)
+        If sender Is numMove1CurPP Then cmove(0).CurrentPP = CByte(numMove1CurPP.Value)
+        If sender Is numMove2CurPP Then cmove(1).CurrentPP = CByte(numMove2CurPP.Value)
+        If sender Is numMove3CurPP Then cmove(2).CurrentPP = CByte(numMove3CurPP.Value)
+        If sender Is numMove4CurPP Then cmove(3).CurrentPP = CByte(numMove4CurPP.Value)
         PKM.Moves = cmove
     End Sub
 
@@ -238,9 +247,9 @@ Public Class dlgMoves
     ''' Esc also runs this, since the form's CancelButton is this button.
     ''' </summary>
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
-        ' Set before Application.Exit, so that FormClosing does not block the shutdown.
-        readytoclose = True
         If MessageBox.Show("Cancel the Pokémon generation process and lose unsaved data?", "Cancel", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes Then
+            ' Set before Application.Exit, so that FormClosing does not block the shutdown.
+            readytoclose = True
             DialogResult = Windows.Forms.DialogResult.Cancel
             Application.Exit()
         End If

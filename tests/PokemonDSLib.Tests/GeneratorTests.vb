@@ -51,6 +51,20 @@ Public Class GeneratorTests
     End Sub
 
     <Fact>
+    Public Sub MovesStepGivesANewMoveItsOwnPP()
+        Dim PKM As New Pokemon With {.Species = New mSpecies(25)}
+        dlgMoves.PKM = PKM
+        Using moves As New dlgMoves
+            moves.Show()
+            Control(moves, "lstMove1").SelectedIndex = 1
+            Control(moves, "numMove1CurPP").Value = 10
+            ' Pound (35 PP) in slot 1, then Karate Chop (25 PP) in slot 2: both are refilled.
+            Control(moves, "lstMove2").SelectedIndex = 2
+            Assert.Equal({35, 25}, PKM.Moves.Take(2).Select(Function(m) CInt(m.CurrentPP)).ToArray)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ActivatorsClearTheChosenButtonsBits()
         Assert.Equal("B2101D40 00000000", Code(&HFFFF, 0, 0)(0))
         Assert.Equal("94000130 FCFF0000", Code(&HFCFF, 0, 0)(0))
