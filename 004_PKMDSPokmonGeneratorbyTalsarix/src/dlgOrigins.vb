@@ -55,8 +55,8 @@ Public Class dlgOrigins
     End Sub
 
     Private Sub Cancel_Button_Click(sender As System.Object, e As System.EventArgs) Handles Cancel_Button.Click
-        readytoclose = True
         If MessageBox.Show("Cancel the Pokémon generation process and lose unsaved data?", "Cancel", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
+            readytoclose = True
             Me.DialogResult = Windows.Forms.DialogResult.Cancel
             Application.Exit()
         End If
@@ -133,6 +133,7 @@ Public Class dlgOrigins
 
 
     Private Sub lstEggLoc_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles lstEggLoc.SelectedIndexChanged
+        If lstEggLoc.SelectedItem Is Nothing Then Exit Sub
         Dim o As PokemonLib.mOrigins = PKM.Origins
         ' Platinum passes the location key as both mMet arguments. Other games pass 0 as the
         ' second.
@@ -162,6 +163,7 @@ Public Class dlgOrigins
     End Sub
 
     Private Sub lstMetLoc_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles lstMetLoc.SelectedIndexChanged
+        If lstMetLoc.SelectedItem Is Nothing Then Exit Sub
         Dim o As PokemonLib.mOrigins = PKM.Origins
         If rdPlatinum.Checked = True Then
             For Each entry In PokemonLib.dpLocations
