@@ -13,8 +13,8 @@ Public Class dlgTrainer
     End Sub
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
-        readytoclose = True
         If MessageBox.Show("Cancel the Pokémon generation process and lose unsaved data?", "Cancel", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes Then
+            readytoclose = True
             Me.DialogResult = _
                 System.Windows.Forms.DialogResult.Cancel
             Application.Exit()
