@@ -106,6 +106,7 @@ Public Class StorageBoxControl
                         ' DoDragDrop returns only when the drag ends, so the target's DragDrop
                         ' handler runs before this call returns.
                         sender.DoDragDrop(sender._Pokemon, DragDropEffects.Move)
+                        Me.Dragin = False
                     Else
                         Me.Dragin = False
                         sender.BackColor = Color.Transparent
@@ -120,6 +121,7 @@ Public Class StorageBoxControl
     Private Sub Slot_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Slot1.DragEnter, Slot10.DragEnter, Slot11.DragEnter, Slot12.DragEnter, Slot13.DragEnter, Slot14.DragEnter, Slot15.DragEnter, Slot16.DragEnter, Slot17.DragEnter, Slot18.DragEnter, Slot19.DragEnter, Slot2.DragEnter, Slot3.DragEnter, Slot4.DragEnter, Slot5.DragEnter, Slot6.DragEnter, Slot7.DragEnter, Slot8.DragEnter, Slot9.DragEnter, Slot20.DragEnter, Slot21.DragEnter, Slot22.DragEnter, Slot23.DragEnter, Slot24.DragEnter, Slot25.DragEnter, Slot26.DragEnter, Slot27.DragEnter, Slot28.DragEnter, Slot29.DragEnter, Slot30.DragEnter
         ' No Move effect is set over the origin itself, so dropping there does not swap.
         If Me.SlotOrigin Is sender Then Exit Sub
+        If Not Me.Dragin OrElse Not e.Data.GetDataPresent(GetType(PokemonLib.Pokemon)) Then Exit Sub
         sender.BackColor = Color.Orange
         sender.BorderStyle = BorderStyle.FixedSingle
         e.Effect = DragDropEffects.Move
