@@ -103,7 +103,7 @@ Public Class dlgMoves
     ''' Every integer from 0 to the last key must be a key of dPKMMoves, or the loop throws. The
     ''' array has last key + 1 slots, so a last key of 5 gives six names at 0 to 5.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dlgMoves_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'set up dictionaries if it hasn't been done
         InitializeDictionaries()
 
@@ -131,7 +131,7 @@ Public Class dlgMoves
     ''' Rebuilds only the slot whose list raised the event. It then refills current PP in all four
     ''' slots to their totals, which discards values typed into the CurPP boxes.
     ''' </summary>
-    Private Sub lstMove1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstMove1.SelectedIndexChanged, lstMove2.SelectedIndexChanged, lstMove3.SelectedIndexChanged, lstMove4.SelectedIndexChanged
+    Private Sub lstMove_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstMove1.SelectedIndexChanged, lstMove2.SelectedIndexChanged, lstMove3.SelectedIndexChanged, lstMove4.SelectedIndexChanged
         If PKM Is New Pokemon Then
             Exit Sub
         End If
@@ -203,7 +203,7 @@ Public Class dlgMoves
     ''' <summary>
     ''' Writes back only the box that changed.
     ''' </summary>
-    Private Sub numMove1CurPP_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numMove4CurPP.ValueChanged, numMove3CurPP.ValueChanged, numMove2CurPP.ValueChanged, numMove1CurPP.ValueChanged
+    Private Sub numMoveCurPP_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numMove4CurPP.ValueChanged, numMove3CurPP.ValueChanged, numMove2CurPP.ValueChanged, numMove1CurPP.ValueChanged
         If PKM Is New Pokemon Then
             Exit Sub
         End If
@@ -216,7 +216,7 @@ Public Class dlgMoves
         PKM.Moves = cmove
     End Sub
 
-    Private Sub numMove1PPUp_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numMove4PPUp.ValueChanged, numMove3PPUp.ValueChanged, numMove2PPUp.ValueChanged, numMove1PPUp.ValueChanged
+    Private Sub numMovePPUp_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numMove4PPUp.ValueChanged, numMove3PPUp.ValueChanged, numMove2PPUp.ValueChanged, numMove1PPUp.ValueChanged
         If PKM Is New Pokemon Then
             Exit Sub
         End If
@@ -255,7 +255,7 @@ Public Class dlgMoves
         End If
     End Sub
 
-    Private Sub dlgOrigins_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub dlgMoves_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Not readytoclose Then
             MessageBox.Show("Please use the Cancel button to end this wizard.", "Close", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             e.Cancel = True
