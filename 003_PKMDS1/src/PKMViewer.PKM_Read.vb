@@ -238,15 +238,15 @@ Partial Public Class PKMViewer
         lblTrainerMemo.Text = PKM.TrainerMemo
     End Sub
 #Region "Form events"
-    Private Sub Form1_DragDrop1(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragDrop
-        Form1_DragDrop_(sender, e)
+    Private Sub PKMViewer_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragDrop
+        OpenDroppedFile(sender, e)
     End Sub
 
-    Private Sub Form1_DragEnter1(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragEnter
-        Form1_DragEnter_(sender, e)
+    Private Sub PKMViewer_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragEnter
+        AcceptFileDrop(sender, e)
     End Sub
 
-    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub PKMViewer_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Count is used as a Boolean, where any nonzero value is True. Only the first open form is
         ' checked and closed, and only when its Name is "ToastForm".
         If Application.OpenForms.Count Then
@@ -256,7 +256,7 @@ Partial Public Class PKMViewer
         End If
     End Sub
 
-    Private Sub Form1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub PKMViewer_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Dim i As Integer
         i = TabControl1.SelectedIndex
         Select Case i
@@ -317,7 +317,7 @@ Partial Public Class PKMViewer
     ''' <summary>
     ''' Only file drops are accepted. Anything else gets the no-drop cursor.
     ''' </summary>
-    Private Sub Form1_DragEnter_(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub AcceptFileDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
 
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             e.Effect = DragDropEffects.Copy
@@ -327,7 +327,7 @@ Partial Public Class PKMViewer
     End Sub
 
 
-    Private Sub Form1_DragDrop_(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub OpenDroppedFile(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             Dim boolBin As Boolean
             ' When several files are dropped, only the first is opened.
@@ -345,7 +345,7 @@ Partial Public Class PKMViewer
         'turns off selection sound on the tab control
         If TabControl1.SelectedIndex = 0 And e.KeyCode = Keys.Left Then
             ' Index 6 is the last tab, so this wrap is only right with exactly seven tabs.
-            ' Form1_KeyDown uses TabCount instead.
+            ' PKMViewer_KeyDown uses TabCount instead.
             TabControl1.SelectedIndex = 6
             e.SuppressKeyPress = True
         End If
@@ -398,7 +398,7 @@ Partial Public Class PKMViewer
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Error " & Err.Number & ":")
         End Try
-        ' Focus goes back to the form so that later arrow keys are handled by Form1_KeyDown.
+        ' Focus goes back to the form so that later arrow keys are handled by PKMViewer_KeyDown.
         Me.Focus()
 
     End Sub
