@@ -36,22 +36,22 @@ Public Class dlgTrainer
         ' set.
         theTrainer = New mTrainer(" ", New mGender(Genders.Male), 0, 0, PKM.Origins.Hometown.Value = Hometowns.Sinnoh)
         pbTrSprite.Image = theTrainer.Image
-        Dim digs As String = ""
-        Dim digs2 As String = ""
+        Dim tidDigits As String = ""
+        Dim sidDigits As String = ""
         With dlgOrigins.metDTP.Value
-            digs = digs & .Month.ToString("00")
-            digs = digs & .Day.ToString("00")
+            tidDigits = tidDigits & .Month.ToString("00")
+            tidDigits = tidDigits & .Day.ToString("00")
             ' Keeps only the last digit of the year. Example: 15 March 2008 at 14:07 gives "03"
             ' "15" "8", so the trainer ID is 3158 and the secret ID is 1407. The largest ID is
             ' 12319, within numTID's 65535.
-            digs = digs & .Year.ToString("0000").Substring(3, 1)
-            digs2 = digs2 & .Hour.ToString("00")
-            digs2 = digs2 & .Minute.ToString("00")
+            tidDigits = tidDigits & .Year.ToString("0000").Substring(3, 1)
+            sidDigits = sidDigits & .Hour.ToString("00")
+            sidDigits = sidDigits & .Minute.ToString("00")
         End With
         ' Month is at least 01, so this value is never zero. It therefore raises ValueChanged,
         ' which copies it into theTrainer.
-        numTID.Value = Decimal.Parse(digs)
-        numSID.Value = Decimal.Parse(digs2)
+        numTID.Value = Decimal.Parse(tidDigits)
+        numSID.Value = Decimal.Parse(sidDigits)
 
         txtTrName.Select()
     End Sub
