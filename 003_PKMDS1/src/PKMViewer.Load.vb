@@ -129,8 +129,8 @@ Partial Public Class PKMViewer
 
     Public Function GetControlByName(ByVal Name As String) As Control
         ' Looks up the backing field, whose name is the control name with a leading underscore, in
-        ' any case. Returns Nothing when there is no such field. The cast throws if the field
-        ' holds something other than a Control.
+        ' any case. Returns Nothing when there is no such field. The conversion throws if the
+        ' field holds something other than a Control.
         Dim Field = Me.GetType.GetField( _
                   "_" & Name, _
                   Reflection.BindingFlags.IgnoreCase Or _
@@ -138,8 +138,7 @@ Partial Public Class PKMViewer
                   Reflection.BindingFlags.Public Or _
                   Reflection.BindingFlags.Instance)
         If Field Is Nothing Then Return Nothing
-        Dim Value = Field.GetValue(Me)
-        Return CType(Value, Control)
+        Return Field.GetValue(Me)
     End Function
 
     Private Sub pbRib_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbRib1.MouseHover, pbRib2.MouseHover, pbRib3.MouseHover, pbRib4.MouseHover, pbRib5.MouseHover, pbRib6.MouseHover, pbRib7.MouseHover, pbRib8.MouseHover, pbRib9.MouseHover, pbRib10.MouseHover, pbRib11.MouseHover, pbRib12.MouseHover, pbRib13.MouseHover, pbRib14.MouseHover, pbRib15.MouseHover, pbRib16.MouseHover, pbRib17.MouseHover, pbRib18.MouseHover, pbRib19.MouseHover, pbRib20.MouseHover, pbRib21.MouseHover, pbRib22.MouseHover, pbRib23.MouseHover, pbRib24.MouseHover, pbRib25.MouseHover, pbRib26.MouseHover, pbRib27.MouseHover, pbRib28.MouseHover, pbRib29.MouseHover, pbRib30.MouseHover, pbRib31.MouseHover, pbRib32.MouseHover, pbRib33.MouseHover, pbRib34.MouseHover, pbRib35.MouseHover, pbRib36.MouseHover, pbRib37.MouseHover, pbRib38.MouseHover, pbRib39.MouseHover, pbRib40.MouseHover, pbRib41.MouseHover, pbRib42.MouseHover, pbRib43.MouseHover, pbRib44.MouseHover, pbRib45.MouseHover, pbRib46.MouseHover, pbRib47.MouseHover, pbRib48.MouseHover, pbRib49.MouseHover, pbRib50.MouseHover, pbRib51.MouseHover, pbRib52.MouseHover, pbRib53.MouseHover, pbRib54.MouseHover, pbRib55.MouseHover, pbRib56.MouseHover, pbRib57.MouseHover, pbRib58.MouseHover, pbRib59.MouseHover, pbRib60.MouseHover, pbRib61.MouseHover, pbRib62.MouseHover, pbRib63.MouseHover, pbRib64.MouseHover, pbRib65.MouseHover, pbRib66.MouseHover, pbRib67.MouseHover, pbRib68.MouseHover, pbRib69.MouseHover, pbRib70.MouseHover, pbRib71.MouseHover, pbRib72.MouseHover, pbRib73.MouseHover, pbRib74.MouseHover, pbRib75.MouseHover, pbRib76.MouseHover, pbRib77.MouseHover, pbRib78.MouseHover, pbRib79.MouseHover, pbRib80.MouseHover

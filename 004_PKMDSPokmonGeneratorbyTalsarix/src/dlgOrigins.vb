@@ -93,15 +93,12 @@ Public Class dlgOrigins
 
 #Region "Game Handlers"
     Private Sub rdRS_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles rdSapphire.CheckedChanged, rdRuby.CheckedChanged
-        Dim checkstate As Boolean = sender.checked
     End Sub
 
     Private Sub rdE_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles rdEmerald.CheckedChanged
-        Dim checkstate As Boolean = sender.checked
     End Sub
 
     Private Sub rdFRLG_CheckedChanged(sender As System.Object, e As EventArgs) Handles rdLeafGreen.CheckedChanged, rdFireRed.CheckedChanged
-        Dim checkstate As Boolean = sender.checked
     End Sub
 
     Private Sub rdDP_CheckedChanged(sender As Object, e As System.EventArgs) Handles rdDiamond.CheckedChanged, rdPearl.CheckedChanged
@@ -125,7 +122,6 @@ Public Class dlgOrigins
     End Sub
 
     Private Sub rdHGSS_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles rdHeartGold.CheckedChanged, rdSoulSilver.CheckedChanged
-        Dim checkstate As Boolean = sender.checked
     End Sub
 #End Region
 

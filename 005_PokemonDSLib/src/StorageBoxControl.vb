@@ -36,7 +36,6 @@ Public Class StorageBoxControl
         Me.Slot28.AllowDrop = True
         Me.Slot29.AllowDrop = True
         Me.Slot30.AllowDrop = True
-        Dim PKM As New PokemonLib.Pokemon
         For Each Slot As Object In Me.boxPanel.Controls
             ' Each slot's number comes from its name, so "Slot12" reads StoredPokemon(11). Every
             ' control in boxPanel must be named "Slot" plus a number from 1 to 30, or the parse or
@@ -57,8 +56,7 @@ Public Class StorageBoxControl
         If FI Is Nothing Then
             Return Nothing
         Else
-            Dim obj As Object = FI.GetValue(Me)
-            Return obj
+            Return FI.GetValue(Me)
         End If
     End Function
     Private Sub Slot1_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Slot1.DragLeave, Slot10.DragLeave, Slot11.DragLeave, Slot12.DragLeave, Slot13.DragLeave, Slot14.DragLeave, Slot15.DragLeave, Slot16.DragLeave, Slot17.DragLeave, Slot18.DragLeave, Slot19.DragLeave, Slot2.DragLeave, Slot3.DragLeave, Slot4.DragLeave, Slot5.DragLeave, Slot6.DragLeave, Slot7.DragLeave, Slot8.DragLeave, Slot9.DragLeave, Slot20.DragLeave, Slot21.DragLeave, Slot22.DragLeave, Slot23.DragLeave, Slot24.DragLeave, Slot25.DragLeave, Slot26.DragLeave, Slot27.DragLeave, Slot28.DragLeave, Slot29.DragLeave, Slot30.DragLeave
@@ -90,7 +88,6 @@ Public Class StorageBoxControl
             Console.WriteLine(ex.Message)
         End Try
         If sender Is Me Then Exit Sub
-        Dim clicks As Integer = e.Clicks()
         If e.Button = MouseButtons.Left Then
             ' Only species ids 1 to 493 can start a drag. Empty slots cannot be picked up but
             ' still accept drops.
