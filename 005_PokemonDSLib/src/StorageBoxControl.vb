@@ -59,7 +59,7 @@ Public Class StorageBoxControl
             Return FI.GetValue(Me)
         End If
     End Function
-    Private Sub Slot1_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Slot1.DragLeave, Slot10.DragLeave, Slot11.DragLeave, Slot12.DragLeave, Slot13.DragLeave, Slot14.DragLeave, Slot15.DragLeave, Slot16.DragLeave, Slot17.DragLeave, Slot18.DragLeave, Slot19.DragLeave, Slot2.DragLeave, Slot3.DragLeave, Slot4.DragLeave, Slot5.DragLeave, Slot6.DragLeave, Slot7.DragLeave, Slot8.DragLeave, Slot9.DragLeave, Slot20.DragLeave, Slot21.DragLeave, Slot22.DragLeave, Slot23.DragLeave, Slot24.DragLeave, Slot25.DragLeave, Slot26.DragLeave, Slot27.DragLeave, Slot28.DragLeave, Slot29.DragLeave, Slot30.DragLeave
+    Private Sub Slot_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Slot1.DragLeave, Slot10.DragLeave, Slot11.DragLeave, Slot12.DragLeave, Slot13.DragLeave, Slot14.DragLeave, Slot15.DragLeave, Slot16.DragLeave, Slot17.DragLeave, Slot18.DragLeave, Slot19.DragLeave, Slot2.DragLeave, Slot3.DragLeave, Slot4.DragLeave, Slot5.DragLeave, Slot6.DragLeave, Slot7.DragLeave, Slot8.DragLeave, Slot9.DragLeave, Slot20.DragLeave, Slot21.DragLeave, Slot22.DragLeave, Slot23.DragLeave, Slot24.DragLeave, Slot25.DragLeave, Slot26.DragLeave, Slot27.DragLeave, Slot28.DragLeave, Slot29.DragLeave, Slot30.DragLeave
         ' The origin keeps its blue highlight while the drag passes over other slots.
         If sender Is Me.SlotOrigin Then Exit Sub
         sender.BackColor = Color.Transparent
