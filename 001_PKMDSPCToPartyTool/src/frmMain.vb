@@ -38,9 +38,9 @@ Public Class frmMain
 
         ' Party and PC output differ only in the value passed to Export.
         If rdParty.Checked = True Then
-            PKM.Export(saveFile.FileName, UCase(saveFile.FileName.Substring(saveFile.FileName.Length - 4, 4)) = ".BIN", &HEC)
+            PKM.Export(saveFile.FileName, UCase(saveFile.FileName.Substring(saveFile.FileName.Length - 4, 4)) = ".BIN", PokemonLib.PKM_Size_Formats.Generation_4_Party)
         Else
-            PKM.Export(saveFile.FileName, UCase(saveFile.FileName.Substring(saveFile.FileName.Length - 4, 4)) = ".BIN", &H88)
+            PKM.Export(saveFile.FileName, UCase(saveFile.FileName.Substring(saveFile.FileName.Length - 4, 4)) = ".BIN", PokemonLib.PKM_Size_Formats.Generation_4)
         End If
     End Sub
 

@@ -144,7 +144,7 @@ Public Class dlgOrigins
         Else
             For Each entry In PokemonLib.dpLocations
                 If entry.Value = lstEggLoc.SelectedItem.ToString Then
-                    o.Egg.Location = New PokemonLib.mMet(entry.Key, CType(0, PokemonLib.DSLocations))
+                    o.Egg.Location = New PokemonLib.mMet(entry.Key, PokemonLib.DSLocations.MysteryZone)
                     Exit For
                 End If
             Next
@@ -171,7 +171,7 @@ Public Class dlgOrigins
         Else
             For Each entry In PokemonLib.dpLocations
                 If entry.Value = lstMetLoc.SelectedItem.ToString Then
-                    o.Location = New PokemonLib.mMet(entry.Key, CType(0, PokemonLib.DSLocations))
+                    o.Location = New PokemonLib.mMet(entry.Key, PokemonLib.DSLocations.MysteryZone)
                     Exit For
                 End If
             Next
@@ -206,7 +206,7 @@ Public Class dlgOrigins
             Dim o As PokemonLib.mOrigins = PKM.Origins
             With o
                 For i As Integer = 0 To lstEggLoc.Items.Count - 1
-                    If lstEggLoc.Items(i) = PokemonLib.dpLocations(CType(0, PokemonLib.DSLocations)) Then
+                    If lstEggLoc.Items(i) = PokemonLib.dpLocations(PokemonLib.DSLocations.MysteryZone) Then
                         lstEggLoc.SelectedIndex = i
                     End If
                 Next

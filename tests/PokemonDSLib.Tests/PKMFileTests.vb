@@ -21,8 +21,8 @@ Public Class PKMFileTests
         Assert.Equal("Master Ball", bulby.Item.Name)
 
         Dim party As String = Temp(".bin"), pc As String = Temp(".pkm")
-        pika.Export(party, True, &HEC)
-        bulby.Export(pc, False, &H88)
+        pika.Export(party, True, PKM_Size_Formats.Generation_4_Party)
+        bulby.Export(pc, False, PKM_Size_Formats.Generation_4)
         Assert.Equal(236, New IO.FileInfo(party).Length)
         Assert.Equal(136, New IO.FileInfo(pc).Length)
         Dim again As Pokemon = OpenPKMFile(party, True)
