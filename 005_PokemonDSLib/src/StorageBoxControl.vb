@@ -1,7 +1,7 @@
 Public Class StorageBoxControl
     Private SlotOrigin As PKM_Slot
     Dim s As PokemonLib.DPSaveFile = Nothing
-    Private Dragin As Boolean = False
+    Private Dragging As Boolean = False
     Public Sub New(ByVal _StorageBox As PokemonLib.StorageBox)
         MyBase.New()
         InitializeComponent()
@@ -67,7 +67,7 @@ Public Class StorageBoxControl
     End Sub
     Private Sub Slot_mouseup(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Slot1.MouseUp, Slot10.MouseUp, Slot11.MouseUp, Slot12.MouseUp, Slot13.MouseUp, Slot14.MouseUp, Slot15.MouseUp, Slot16.MouseUp, Slot17.MouseUp, Slot18.MouseUp, Slot19.MouseUp, Slot2.MouseUp, Slot3.MouseUp, Slot4.MouseUp, Slot5.MouseUp, Slot6.MouseUp, Slot7.MouseUp, Slot8.MouseUp, Slot9.MouseUp, Slot20.MouseUp, Slot21.MouseUp, Slot22.MouseUp, Slot23.MouseUp, Slot24.MouseUp, Slot25.MouseUp, Slot26.MouseUp, Slot27.MouseUp, Slot28.MouseUp, Slot29.MouseUp, Slot30.MouseUp
         ' Releasing the mouse cancels the drag state and forgets the origin.
-        Me.Dragin = False
+        Me.Dragging = False
         Try
             Me.SlotOrigin.BackColor = Color.Transparent
             Me.SlotOrigin.BorderStyle = BorderStyle.None
@@ -96,16 +96,16 @@ Public Class StorageBoxControl
                     ' Pressing the slot that is already the origin ends the selection instead of
                     ' starting a second drag.
                     If Me.SlotOrigin IsNot sender Then
-                        Me.Dragin = True
+                        Me.Dragging = True
                         sender.BackColor = Color.LightSkyBlue
                         sender.BorderStyle = BorderStyle.FixedSingle
                         Me.SlotOrigin = sender
                         ' DoDragDrop returns only when the drag ends, so the target's DragDrop
                         ' handler runs before this call returns.
                         sender.DoDragDrop(sender._Pokemon, DragDropEffects.Move)
-                        Me.Dragin = False
+                        Me.Dragging = False
                     Else
-                        Me.Dragin = False
+                        Me.Dragging = False
                         sender.BackColor = Color.Transparent
                         sender.BorderStyle = BorderStyle.None
                     End If
@@ -118,7 +118,7 @@ Public Class StorageBoxControl
     Private Sub Slot_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Slot1.DragEnter, Slot10.DragEnter, Slot11.DragEnter, Slot12.DragEnter, Slot13.DragEnter, Slot14.DragEnter, Slot15.DragEnter, Slot16.DragEnter, Slot17.DragEnter, Slot18.DragEnter, Slot19.DragEnter, Slot2.DragEnter, Slot3.DragEnter, Slot4.DragEnter, Slot5.DragEnter, Slot6.DragEnter, Slot7.DragEnter, Slot8.DragEnter, Slot9.DragEnter, Slot20.DragEnter, Slot21.DragEnter, Slot22.DragEnter, Slot23.DragEnter, Slot24.DragEnter, Slot25.DragEnter, Slot26.DragEnter, Slot27.DragEnter, Slot28.DragEnter, Slot29.DragEnter, Slot30.DragEnter
         ' No Move effect is set over the origin itself, so dropping there does not swap.
         If Me.SlotOrigin Is sender Then Exit Sub
-        If Not Me.Dragin OrElse Not e.Data.GetDataPresent(GetType(PokemonLib.Pokemon)) Then Exit Sub
+        If Not Me.Dragging OrElse Not e.Data.GetDataPresent(GetType(PokemonLib.Pokemon)) Then Exit Sub
         sender.BackColor = Color.Orange
         sender.BorderStyle = BorderStyle.FixedSingle
         e.Effect = DragDropEffects.Move
@@ -140,7 +140,7 @@ Public Class StorageBoxControl
         sender.BorderStyle = BorderStyle.None
         Me.SlotOrigin.BackColor = Color.Transparent
         Me.SlotOrigin.BorderStyle = BorderStyle.None
-        Me.Dragin = False
+        Me.Dragging = False
         ' SlotOrigin is reset to a detached slot instead of Nothing. The other handlers can then
         ' clear its colours without a null check, and it never equals a real slot.
         Me.SlotOrigin = New PKM_Slot
