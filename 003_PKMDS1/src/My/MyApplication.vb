@@ -18,11 +18,7 @@ Namespace My
             End If
             Try
                 Dim info As New FileInfo(e.CommandLine(0))
-                If LCase(info.Extension) = ".pkm" Or LCase(info.Extension) = ".bin" Then
-                    My.Forms.PKMViewer.strFileName = e.CommandLine(0)
-                Else
-                    Exit Sub
-                End If
+                If LCase(info.Extension) <> ".pkm" And LCase(info.Extension) <> ".bin" Then Exit Sub
                 My.Forms.PKMViewer.strFileName = e.CommandLine(0)
                 ' Passes True only when the name ends in ".bin" in any case, e.g. "save.BIN". A
                 ' name shorter than 4 characters makes Substring throw, and the Catch below
