@@ -83,18 +83,17 @@ Partial Public Class PKMViewer
             ts.Show()
         End If
 
-        ' One slot per argument. A slot stays Nothing when its argument is not a .pkm file, and
-        ' gets a placeholder text when FileInfo throws.
+        ' One slot per argument. A slot stays Nothing when its argument is not a .pkm file or when
+        ' FileInfo throws.
         Dim args(My.Application.CommandLineArgs.Count - 1) As String
         Dim arg As Integer = 0
         For Each strFile As String In My.Application.CommandLineArgs
             Try
                 Dim fi As New FileInfo(strFile)
-                If String.Equals(fi.Extension, ".pkm", StringComparison.OrdinalIgnoreCase) Then
+                If LCase(fi.Extension) = ".pkm" Then
                     args(arg) = strFile
                 End If
             Catch ex As Exception
-                args(arg) = "Could not write argument."
             End Try
             arg += 1
         Next
@@ -108,7 +107,7 @@ Partial Public Class PKMViewer
 
         ' Only the first argument is opened. A Nothing slot compares equal to "" here, so a
         ' non-.pkm first argument opens nothing.
-        If args(0) <> "" AndAlso args(0) <> "Could not write argument." Then
+        If args(0) <> "" Then
             strFileName = args(0)
             PKM = OpenPKMFile(strFileName, UCase(strFileName.Substring(strFileName.Length - 4, 4)) = ".BIN")
             PKM_Read()
