@@ -39,7 +39,7 @@ Public Class Form1
         Finally
             ' Runs after either open attempt, so the form is refilled from whatever save S holds when
             ' the block ends.
-            If S.GetType() IsNot GetType(Object) Then SetFormProperties()
+            If TypeOf S Is DPSaveFile Then SetFormProperties()
         End Try
 
 
@@ -57,7 +57,7 @@ Public Class Form1
             Return
         End If
 
-        If S.GetType() IsNot GetType(Object) Then S.SaveData(saveFile.FileName)
+        If TypeOf S Is DPSaveFile Then S.SaveData(saveFile.FileName)
     End Sub
 
     ''' <summary>
