@@ -283,7 +283,7 @@ Partial Public Class PKMViewer
         End Select
 
         ' Up moves forward through the folder list and Down moves back, each wrapping at the ends.
-        ' dir only becomes True once a folder has been chosen.
+        ' dir is True only while a chosen folder's .pkm files are listed.
         If dir Then
             Select Case e.KeyCode
                 Case Keys.Up
@@ -375,6 +375,7 @@ Partial Public Class PKMViewer
                     Dim diar1 As IO.FileInfo() = di.GetFiles("*.pkm")
                     If diar1.Length = 0 Then
                         MsgBox("No .pkm files were found in the chosen directory.", MsgBoxStyle.OkOnly, "Error")
+                        dir = False
                         Exit Sub
                     End If
 

@@ -37,6 +37,27 @@ Public Class ViewerTests
     End Sub
 
     <Fact>
+    Public Sub AFolderWithoutPKMFilesEndsFolderBrowsing()
+        Dim empty As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString("N"))).FullName
+        Using viewer As New PKMViewer, answer As New Timer With {.Interval = 200, .Enabled = True}
+            viewer.Show()
+            ' Chooses the empty folder (Mono's folder dialog keeps the path on the dialog its tree belongs to),
+            ' then closes the "No .pkm files" message.
+            AddHandler answer.Tick, Sub()
+                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                            If f Is viewer Then Continue For
+                                            Dim tree As TreeView = f.Controls.OfType(Of TreeView).FirstOrDefault
+                                            If tree IsNot Nothing Then CType(tree.GetType.GetField("parentDialog", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(tree), FolderBrowserDialog).SelectedPath = empty
+                                            f.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+                                        Next
+                                    End Sub
+            GeneratorTests.Control(viewer, "btnLoadDir").PerformClick()
+            ' No folder list was made, so Up must leave folder browsing alone.
+            viewer.GetType.GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(viewer, {New KeyEventArgs(Keys.Up)})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub HiddenPowerTakesTheLowBits()
         Dim p As Pokemon = OpenPKMFile("Data/pika.pkm", False)
         ' All IVs 31: every bit set, so Dark (17) at 70.
